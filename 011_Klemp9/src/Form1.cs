@@ -731,5 +731,10 @@ namespace Klemp9
 			Form1.__ENCAddToList(this);
 			this.InitializeComponent();
 		}
+		[STAThread]
+		public static void Main()
+		{
+			Application.Run(new Form1());
+		}
 	}
 }

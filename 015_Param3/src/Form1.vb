@@ -12,6 +12,7 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Text1 = InputBox("Alter: ", , "11")
         Dim i As Object = -1
+        ReDim Text2(5)
         ' Stops at an empty entry or after the sixth, within Text2's bounds.
         Do
             i += 1

@@ -6,11 +6,11 @@ Public Class Hallo1ATests
     Sub EachAnswerGetsItsReply()
         Using f = Shown(Hallo1A.My.MyProject.Forms.Form1)
             Assert.Equal("Hallo, wie geht es denn so?", f.Text)
-            For Each answer In {
+            For Each reply In {
                     ({"Prima", "Das ist ja toll!"}), ({"Gut", "Das freut mich!"}), ({"Es geht", "Wenn das so ist..."}),
                     ({"Schlecht", "Das tut mir Leid!"}), ({"Miserabel", "Das ist ja schrecklich!"})}
-                Click(f, answer(0))
-                Assert.Equal(answer(1), f.Label1.Text)
+                Click(f, reply(0))
+                Assert.Equal(reply(1), f.Label1.Text)
             Next
         End Using
     End Sub

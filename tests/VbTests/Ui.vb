@@ -28,8 +28,43 @@ Module Ui
     Sub Click(parent As Control, text As String)
         Dim c = ByText(parent, text)
         Assert.NotNull(c)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        If TypeOf c Is Button Then
+            DirectCast(c, Button).PerformClick()
+        Else
+            GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        End If
         Application.DoEvents()
+    End Sub
+
+    Private ReadOnly Answers As New Queue(Of String)
+    Private WithEvents Answerer As New Timer With {.Interval = 50}
+
+    ''' <summary>
+    ''' Answers the dialogs that the next click opens, one answer each, from a timer started before
+    ''' the click, as a user would: the answer goes into the dialog's text box and OK is pressed;
+    ''' Nothing presses Cancel. Answers left over from an earlier call are dropped.
+    ''' </summary>
+    Sub Answer(ParamArray replies As String())
+        Answers.Clear()
+        For Each reply In replies
+            Answers.Enqueue(reply)
+        Next
+        Answerer.Start()
+    End Sub
+
+    Private Sub Answerer_Tick() Handles Answerer.Tick
+        For Each dialog As Form In Application.OpenForms
+            If Not dialog.Modal OrElse Answers.Count = 0 Then Continue For
+            Dim reply = Answers.Dequeue()
+            If reply Is Nothing Then
+                dialog.CancelButton.PerformClick()
+            Else
+                dialog.Controls.OfType(Of TextBox)().First().Text = reply
+                dialog.AcceptButton.PerformClick()
+            End If
+            Return
+        Next
+        If Answers.Count = 0 Then Answerer.Stop()
     End Sub
 
 End Module

@@ -1,5 +1,4 @@
 Imports System.Diagnostics
-Imports Xunit
 
 Public Class Basic1Tests
 

@@ -1,5 +1,3 @@
-Imports Xunit
-
 Public Class Mathe5Tests
 
     ''' <summary>Types the three fields, clicks Fertig and returns the fields and the top line.</summary>

@@ -1,5 +1,3 @@
-Imports Xunit
-
 Public Class Param1ATests
 
     ''' <summary>Neu with two answers, then Tausch 1 (no change) and Tausch 2 (swapped).</summary>

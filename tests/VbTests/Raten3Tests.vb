@@ -1,5 +1,3 @@
-Imports Xunit
-
 Public Class Raten3Tests
 
     Private Shared Sub Guess(f As Raten3.Form1, text As String)

@@ -1,7 +1,3 @@
-Imports System.Reflection
-Imports System.Windows.Forms
-Imports Xunit
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
@@ -35,6 +31,15 @@ Module Ui
         End If
         Application.DoEvents()
     End Sub
+
+    ''' <summary>What the screen shows of the control's client area, as painted so far.</summary>
+    Function Screenshot(c As Control) As Bitmap
+        Dim shot As New Bitmap(c.ClientSize.Width, c.ClientSize.Height)
+        Using g = Graphics.FromImage(shot)
+            g.CopyFromScreen(c.PointToScreen(Point.Empty), Point.Empty, shot.Size)
+        End Using
+        Return shot
+    End Function
 
     Private ReadOnly Answers As New Queue(Of String)
     Private WithEvents Answerer As New Timer With {.Interval = 50}

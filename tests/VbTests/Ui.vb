@@ -41,6 +41,21 @@ Module Ui
         Return shot
     End Function
 
+    ''' <summary>
+    ''' Lays the files of NNN_Name/data/, which stands for drive c:\, into the current folder under
+    ''' the one file name that their Windows path is on Linux, as the README's start command does.
+    ''' </summary>
+    Sub LayOut(program As String)
+        Dim top = AppDomain.CurrentDomain.BaseDirectory
+        Do Until IO.File.Exists(IO.Path.Combine(top, "Programme.slnx"))
+            top = IO.Path.GetDirectoryName(top.TrimEnd("/"c))
+        Loop
+        Dim data = IO.Path.Combine(top, program, "data")
+        For Each file In IO.Directory.GetFiles(data, "*", IO.SearchOption.AllDirectories)
+            IO.File.Copy(file, "c:" & file.Substring(data.Length).Replace("/", "\"), True)
+        Next
+    End Sub
+
     Private ReadOnly Answers As New Queue(Of String)
     Private WithEvents Answerer As New Timer With {.Interval = 50}
 

@@ -575,12 +575,10 @@ namespace Klemp9
 				using (StreamReader streamReader = new StreamReader(Dateiname))
 				{
 					string text;
-					do
+					while ((text = streamReader.ReadLine()) != null)
 					{
-						text = streamReader.ReadLine();
 						Form1.Diagnose.Add(text, null, null, null);
 					}
-					while (text != null);
 					streamReader.Close();
 				}
 			}

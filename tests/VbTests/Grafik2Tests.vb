@@ -10,8 +10,7 @@ Public Class Grafik2Tests
             Dim shot = Screenshot(f)
             ' The rising line i = 10 runs from (0, 40) to (Width, Height - 40), the falling one from
             ' (60, 0) to (Width - 60, Height); a point an eighth of the way along each.
-            Dim x = f.Width \ 8
-            Dim onLines = {New Point(x, 40 + (f.Height - 80) \ 8), New Point(60 + (f.Width - 120) \ 8, f.Height \ 8)}
+            Dim onLines = {New Point(f.Width \ 8, 40 + (f.Height - 80) \ 8), New Point(60 + (f.Width - 120) \ 8, f.Height \ 8)}
             For Each p In onLines
                 Assert.NotEqual(background, shot.GetPixel(p.X, p.Y).ToArgb())
             Next

@@ -19,6 +19,7 @@ Public Class Movie2ATests
     <Fact>
     Sub BewegenStopsTwentyPixelsShortOfTheRightEdge()
         Using f = Shown(Movie2A.My.MyProject.Forms.Form1)
+            ' Kreis.Bewegen takes the label's width before the move, then sets it to 180 + 20.
             Dim width = f.Label1.Width
             Click(f, "Bewegen")
             Assert.Equal(f.Width - 20, f.Label1.Left + width)

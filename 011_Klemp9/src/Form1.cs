@@ -544,8 +544,8 @@ namespace Klemp9
 			this.EndeToolStripMenuItem.Size = new Size(153, 22);
 			this.EndeToolStripMenuItem.Text = "Ende";
 			this.OpenFileDialog1.FileName = "OpenFileDialog1";
-			this.OpenFileDialog1.Filter = "\"Textdateien (*.txt)|*.txt|Alle Dateien (*.*)|*.*\"";
-			this.SaveFileDialog1.Filter = "\"Textdateien (*.txt)|*.txt";
+			this.OpenFileDialog1.Filter = "Textdateien (*.txt)|*.txt|Alle Dateien (*.*)|*.*";
+			this.SaveFileDialog1.Filter = "Textdateien (*.txt)|*.txt";
 			base.AutoScaleDimensions = new SizeF(8f, 16f);
 			this.AutoScaleMode = AutoScaleMode.Font;
 			base.ClientSize = new Size(492, 387);

@@ -11,8 +11,8 @@ Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Text1 = InputBox("Alter: ", , "55")
-        ' Text1 is converted to Integer here, so an empty or non-numeric entry throws
-        ' InvalidCastException.
+        ' Cancel or an entry that is no number leaves the label as it is.
+        If Not IsNumeric(Text1) Then Exit Sub
         Label1.Text = Typ(Text1)
     End Sub
 
@@ -24,6 +24,7 @@ Public Class Form1
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Text1 = InputBox("Alter: ", , "11")
+        If Not IsNumeric(Text1) Then Exit Sub
         Text2 = InputBox("Charakter: ", , "noch viel vor")
         Label1.Text = Typ(Text1, Text2)
     End Sub

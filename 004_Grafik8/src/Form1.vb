@@ -44,6 +44,7 @@ Public Class Form1
             Grafik.FillRectangle(FarbeT, 45 + i * CInt(Width / 3 - 20), 175, CInt(Width / 4 - 10), CInt(Height / 3 - 10) + FaktorY)
 
         Next
+        Grafik.Dispose()
 
     End Sub
 

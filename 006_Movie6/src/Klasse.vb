@@ -21,7 +21,9 @@ Public Class Bild
     '-- Methoden -------------------------------------------------
     Public Sub Erscheinen()
         Try
+            Dim Alt As Image = Rahmen.Image
             Rahmen.Image = Image.FromFile(Name)
+            If Alt IsNot Nothing Then Alt.Dispose()
         Catch
             ' A missing or unreadable file sets the window title instead of throwing, and the
             ' previous image stays.

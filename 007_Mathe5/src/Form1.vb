@@ -41,6 +41,10 @@ Public Class Form1
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If Not (IsNumeric(TextBox1.Text) And IsNumeric(TextBox2.Text) And IsNumeric(TextBox3.Text)) Then
+            Label4.Text = "Quatsch!"
+            Exit Sub
+        End If
         Label4.Text = "Das ist das Ergebnis:"
 
         Zins1.SetKapital(TextBox1.Text)

@@ -4,7 +4,7 @@ Module Module1
 
     Sub Main()
         Console.WriteLine("Hallo!")
-        ' Repeats the question until the answer is exactly "gut" or "schlecht".
+        ' Repeats the question until the answer is exactly "gut" or "schlecht", or the input ends.
         Do
             Console.WriteLine("Wie geht es?")
             Antwort = Console.ReadLine
@@ -17,7 +17,7 @@ Module Module1
                 Console.WriteLine("Das tut mir Leid!")
             End If
 
-        Loop Until Antwort = "gut" Or Antwort = "schlecht"
+        Loop Until Antwort = "gut" Or Antwort = "schlecht" Or Antwort Is Nothing
         ' Waits for a key so the output stays visible.
         Console.ReadKey()
     End Sub

@@ -18,5 +18,6 @@ Public Class Form1
             ' absteigende Linien
             Grafik.DrawLine(Stift, i * 6, 0, Width - i * 6, Height)
         Next
+        Grafik.Dispose()
     End Sub
 End Class

@@ -646,6 +646,7 @@ namespace Klemp9
 					e.Graphics.DrawString(Conversions.ToString(Form1.Psycho[i]), font, Brushes.Black, 50f, (float)(50 + 20 * i));
 				}
 			}
+			font.Dispose();
 		}
 		private void Form1_Load(object sender, EventArgs e)
 		{
@@ -696,7 +697,10 @@ namespace Klemp9
 		}
 		private void SpeichernToolStripMenuItem_Click(object sender, EventArgs e)
 		{
-			this.SaveFileDialog1.ShowDialog();
+			if (this.SaveFileDialog1.ShowDialog() != DialogResult.OK)
+			{
+				return;
+			}
 			this.SaveText(this.SaveFileDialog1.FileName);
 		}
 		private void DruckenToolStripMenuItem_Click(object sender, EventArgs e)
@@ -708,16 +712,18 @@ namespace Klemp9
 			if (!Form1.Sicher)
 			{
 				DialogResult num = MessageBox.Show("Alle Eingaben (noch mal) speichern?", "", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question);
-				if (num == DialogResult.Yes)
+				if (num == DialogResult.Yes && this.SaveFileDialog1.ShowDialog() == DialogResult.OK)
 				{
-					this.SaveFileDialog1.ShowDialog();
 					this.SaveText(this.SaveFileDialog1.FileName);
 				}
 				if (num == DialogResult.Cancel)
 				{
 					return;
 				}
-				Form1.Sicher = true;
+				if (num == DialogResult.No)
+				{
+					Form1.Sicher = true;
+				}
 			}
 			base.Close();
 		}

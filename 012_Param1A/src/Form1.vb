@@ -44,10 +44,12 @@ Public Class Form1
             Label1.Text = Text1
             Label2.Text = Text2
         Else
-            ' InputBox text is converted to Single implicitly, so empty input (Cancel) or
-            ' non-numeric text throws InvalidCastException.
-            Zahl1 = InputBox("1. Zahl", "Bestätigen oder NEU", "0")
-            Zahl2 = InputBox("2. Zahl", "Bestätigen oder NEU", "1")
+            ' Cancel or text that is no number in either box leaves both numbers as they were.
+            Dim Eingabe1 As String = InputBox("1. Zahl", "Bestätigen oder NEU", "0")
+            Dim Eingabe2 As String = InputBox("2. Zahl", "Bestätigen oder NEU", "1")
+            If Not (IsNumeric(Eingabe1) And IsNumeric(Eingabe2)) Then Exit Sub
+            Zahl1 = Eingabe1
+            Zahl2 = Eingabe2
             Label1.Text = Zahl1
             Label2.Text = Zahl2
         End If

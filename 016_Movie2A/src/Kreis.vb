@@ -19,6 +19,7 @@ Public Class Kreis
         Dim s As New Font("Arial", 12, FontStyle.Regular)
         Grafik.DrawString("A = " & Flaeche(), s, Brushes.Black, x + 35, y + 70)
         Grafik.DrawString("U = " & Umfang(), s, Brushes.Black, x + 35, y + 100)
+        s.Dispose()
     End Sub
     Public Sub Bewegen()
         ' This blocks the UI thread until the label stops 20 pixels before the form's right edge.

@@ -80,7 +80,7 @@ public class Klemp9Tests {
         var path = Path.GetFullPath("log" + Guid.NewGuid() + ".txt");
         using var f = Start();
         var log = Fertig(f, "Ich bin müde.", "Ich bin traurig.");
-        var messages = Ui.Answer(null, "OK");
+        var messages = Ui.Answer("/proc/log.txt", "OK");
         f.SpeichernToolStripMenuItem.PerformClick();
         Assert.Equal(new[] { "Daten lassen sich nicht speichern!" }, messages);
         Ui.Answer(path);
@@ -136,6 +136,13 @@ public class Klemp9Tests {
         g.EndeToolStripMenuItem.PerformClick();
         Assert.Equal(new[] { "Alle Eingaben (noch mal) speichern?" }, messages);
         Assert.True(g.IsDisposed);
+        File.Delete(PsychoX);
+        using var h = Start();
+        log = Fertig(h, "Bis morgen.");
+        messages = Ui.Answer("Yes", null, "Yes");
+        h.EndeToolStripMenuItem.PerformClick();
+        Assert.Equal(new[] { "Alle Eingaben (noch mal) speichern?", "Alle Eingaben (noch mal) speichern?" }, messages);
+        Assert.Equal(log, File.ReadAllLines(PsychoX));
     }
 
     [Fact]

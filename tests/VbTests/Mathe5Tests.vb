@@ -20,8 +20,9 @@ Public Class Mathe5Tests
     End Sub
 
     <Fact>
-    Sub NoZeroOrTwoZerosAreRefused()
+    Sub NoNumberNoZeroOrTwoZerosAreRefused()
         Using f = Shown(Mathe5.My.MyProject.Forms.Form1)
+            Assert.Equal({"", "5", "0", "Quatsch!"}, Fertig(f, "", "5", "0"))
             Assert.Equal({"1000", "5", "50", "Keine oder zu viele Nullen!"}, Fertig(f, "1000", "5", "50"))
             Assert.Equal({"0", "5", "0", "Keine oder zu viele Nullen!"}, Fertig(f, "0", "5", "0"))
         End Using

@@ -18,8 +18,9 @@ Public Class Param1ATests
             Click(f, "Strings")
             Assert.Equal("Zahlen", f.Button4.Text)
             NeuAndTausch(f, "2,5", "7")
-            Answer("zwei")
-            Assert.Throws(Of InvalidCastException)(Sub() Click(f, "Neu"))
+            Answer("zwei", "3")
+            Click(f, "Neu")
+            Assert.Equal({"7", "2,5"}, {f.Label1.Text, f.Label2.Text})
             Click(f, "Zahlen")
             Assert.Equal("Strings", f.Button4.Text)
         End Using

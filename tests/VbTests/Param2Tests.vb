@@ -18,10 +18,15 @@ Public Class Param2Tests
     End Sub
 
     <Fact>
-    Sub AnAgeThatIsNoNumberThrowsInvalidCast()
+    Sub AnAgeThatIsNoNumberOrCancelledLeavesTheLabel()
         Using f = Shown(Param2.My.MyProject.Forms.Form1)
+            Click(f, "Keine")
             Answer("alt")
-            Assert.Throws(Of InvalidCastException)(Sub() Click(f, "Alter"))
+            Click(f, "Alter")
+            Assert.Equal("Ich bin 99 und habe fertig", f.Label1.Text)
+            Answer(Nothing, "nicht gefragt")
+            Click(f, "Beide")
+            Assert.Equal("Ich bin 99 und habe fertig", f.Label1.Text)
         End Using
     End Sub
 

@@ -1,8 +1,11 @@
 Public Class Param3Tests
 
     <Fact>
-    Sub AskingStopsAtAnEmptyText()
+    Sub AskingStopsAfterTheSixthTextOrAtAnEmptyOne()
         Using f = Shown(Param3.My.MyProject.Forms.Form1)
+            Answer("12", "a", "b", "c", "d", "e", "f", "nicht gefragt")
+            Click(f, "Alter + Texte")
+            Assert.Equal("Ich bin 12 und habe das: a b c d e f ", f.Label1.Text)
             Answer("11", "Mut", "Witz", "")
             Click(f, "Alter + Texte")
             Assert.Equal("Ich bin 11 und habe das: Mut Witz     ", f.Label1.Text)
@@ -10,11 +13,12 @@ Public Class Param3Tests
     End Sub
 
     <Fact>
-    Sub AskingStopsAfterTheSixthText()
+    Sub AnAgeThatIsNoNumberAsksNoTexts()
         Using f = Shown(Param3.My.MyProject.Forms.Form1)
-            Answer("12", "a", "b", "c", "d", "e", "f", "nicht gefragt")
+            Dim before = f.Label1.Text
+            Answer("elf", "Mut", "")
             Click(f, "Alter + Texte")
-            Assert.Equal("Ich bin 12 und habe das: a b c d e f ", f.Label1.Text)
+            Assert.Equal(before, f.Label1.Text)
         End Using
     End Sub
 

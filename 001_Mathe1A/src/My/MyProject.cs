@@ -59,9 +59,7 @@ internal static class MyProject {
                     return new T();
                 }
                 catch (System.Reflection.TargetInvocationException ex) when (SetProjectError(ex) && ex.InnerException != null) {
-                    string resourceString = Microsoft.VisualBasic.CompilerServices.Utils.GetResourceString("WinForms_SeeInnerException", ex.InnerException.Message);
-                    System.Exception innerException = ex.InnerException;
-                    throw new System.InvalidOperationException(resourceString, innerException);
+                    throw new System.InvalidOperationException(Microsoft.VisualBasic.CompilerServices.Utils.GetResourceString("WinForms_SeeInnerException", ex.InnerException.Message), ex.InnerException);
                 }
                 finally {
                     m_FormBeingCreated.Remove(typeof(T));

@@ -8,7 +8,7 @@ internal sealed class MySettings : global::System.Configuration.ApplicationSetti
 
     private static MySettings defaultInstance = (MySettings)global::System.Configuration.SettingsBase.Synchronized(new MySettings());
 
-    private static object addedHandlerLockObject = global::System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(new object());
+    private static object addedHandlerLockObject = new object();
 
     [global::System.Diagnostics.DebuggerNonUserCode()]
     public MySettings() {
@@ -25,19 +25,10 @@ internal sealed class MySettings : global::System.Configuration.ApplicationSetti
     public static MySettings Default {
         get {
             if (!addedHandler) {
-                object obj = addedHandlerLockObject;
-                global::Microsoft.VisualBasic.CompilerServices.ObjectFlowControl.CheckForSyncLockOnValueType(obj);
-                bool lockTaken = false;
-                try {
-                    global::System.Threading.Monitor.Enter(obj, ref lockTaken);
+                lock (addedHandlerLockObject) {
                     if (!addedHandler) {
                         global::Mathe1A.My.MyProject.Application.Shutdown += AutoSaveSettings;
                         addedHandler = true;
-                    }
-                }
-                finally {
-                    if (lockTaken) {
-                        global::System.Threading.Monitor.Exit(obj);
                     }
                 }
             }

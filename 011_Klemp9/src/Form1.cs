@@ -651,7 +651,7 @@ namespace Klemp9
 		private void Form1_Load(object sender, EventArgs e)
 		{
 			VBMath.Randomize();
-			this.LoadText("c:\\Basic\\Test\\Diagnose.txt");
+			this.LoadText(Form1.Pfad + "Diagnose.txt");
 			this.HScrollBar1.LargeChange = 1;
 			this.HScrollBar1.Minimum = 1;
 			this.HScrollBar1.Maximum = Form1.Diagnose.Count;
@@ -661,10 +661,10 @@ namespace Klemp9
 		{
 			if (!Form1.Sicher)
 			{
-				DialogResult num = MessageBox.Show("Alle Eingaben (noch mal) speichern?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question);
-				if (num == DialogResult.Yes)
+				DialogResult antwort = MessageBox.Show("Alle Eingaben (noch mal) speichern?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question);
+				if (antwort == DialogResult.Yes)
 				{
-					this.SaveText("c:\\Basic\\Test\\PsychoX.txt");
+					this.SaveText(Form1.Pfad + "PsychoX.txt");
 				}
 			}
 		}
@@ -705,22 +705,22 @@ namespace Klemp9
 		}
 		private void DruckenToolStripMenuItem_Click(object sender, EventArgs e)
 		{
-			this.PrintText("c:\\Basic\\Test\\PsychoX.txt");
+			this.PrintText(Form1.Pfad + "PsychoX.txt");
 		}
 		private void EndeToolStripMenuItem_Click(object sender, EventArgs e)
 		{
 			if (!Form1.Sicher)
 			{
-				DialogResult num = MessageBox.Show("Alle Eingaben (noch mal) speichern?", "", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question);
-				if (num == DialogResult.Yes && this.SaveFileDialog1.ShowDialog() == DialogResult.OK)
+				DialogResult antwort = MessageBox.Show("Alle Eingaben (noch mal) speichern?", "", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question);
+				if (antwort == DialogResult.Yes && this.SaveFileDialog1.ShowDialog() == DialogResult.OK)
 				{
 					this.SaveText(this.SaveFileDialog1.FileName);
 				}
-				if (num == DialogResult.Cancel)
+				if (antwort == DialogResult.Cancel)
 				{
 					return;
 				}
-				if (num == DialogResult.No)
+				if (antwort == DialogResult.No)
 				{
 					Form1.Sicher = true;
 				}

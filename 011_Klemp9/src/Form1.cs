@@ -598,11 +598,9 @@ namespace Klemp9
 			{
 				using (StreamWriter streamWriter = new StreamWriter(Dateiname))
 				{
-					int num = 1;
-					int count = Form1.Psycho.Count;
-					for (int i = num; i <= count; i++)
+					for (int i = 1; i <= Form1.Psycho.Count; i++)
 					{
-						streamWriter.WriteLine(RuntimeHelpers.GetObjectValue(Form1.Psycho[i]));
+						streamWriter.WriteLine(Form1.Psycho[i]);
 					}
 					streamWriter.Close();
 				}
@@ -635,16 +633,10 @@ namespace Klemp9
 		}
 		private void PrintDocument1_PrintPage(object sender, PrintPageEventArgs e)
 		{
-			FontStyle fontStyle = FontStyle.Regular;
-			Font font = new Font("Arial", 10f, fontStyle);
-			int num = 1;
-			int count = Form1.Psycho.Count;
-			checked
+			Font font = new Font("Arial", 10f, FontStyle.Regular);
+			for (int i = 1; i <= Form1.Psycho.Count; i++)
 			{
-				for (int i = num; i <= count; i++)
-				{
-					e.Graphics.DrawString(Conversions.ToString(Form1.Psycho[i]), font, Brushes.Black, 50f, (float)(50 + 20 * i));
-				}
+				e.Graphics.DrawString(Conversions.ToString(Form1.Psycho[i]), font, Brushes.Black, 50f, 50 + 20 * i);
 			}
 			font.Dispose();
 		}

@@ -7,9 +7,7 @@ using System.Drawing;
 using System.Drawing.Printing;
 using System.IO;
 using System.Runtime.CompilerServices;
-using System.Threading;
 using System.Windows.Forms;
-using System.Collections.Generic;
 namespace Klemp9
 {
 	[global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated]
@@ -384,46 +382,8 @@ namespace Klemp9
 				}
 			}
 		}
-		private static List<WeakReference> __ENCList = new List<WeakReference>();
 		private static Collection Diagnose = new Collection();
 		private static Collection Psycho = new Collection();
-		[DebuggerNonUserCode]
-		private static void __ENCAddToList(object value)
-		{
-			List<WeakReference> list = Form1.__ENCList;
-			bool lockTaken = false;
-			try
-			{
-				Monitor.Enter(list, ref lockTaken);
-				if (Form1.__ENCList.Count == Form1.__ENCList.Capacity)
-				{
-					int num2 = 0;
-					int num = Form1.__ENCList.Count - 1;
-					for (int i = 0; i <= num; i++)
-					{
-						WeakReference weakReference = Form1.__ENCList[i];
-						if (weakReference.IsAlive)
-						{
-							if (i != num2)
-							{
-								Form1.__ENCList[num2] = Form1.__ENCList[i];
-							}
-							num2++;
-						}
-					}
-					Form1.__ENCList.RemoveRange(num2, Form1.__ENCList.Count - num2);
-					Form1.__ENCList.Capacity = Form1.__ENCList.Count;
-				}
-				Form1.__ENCList.Add(new WeakReference(RuntimeHelpers.GetObjectValue(value)));
-			}
-			finally
-			{
-				if (lockTaken)
-				{
-					Monitor.Exit(list);
-				}
-			}
-		}
 		[DebuggerNonUserCode]
 		protected override void Dispose(bool disposing)
 		{
@@ -582,14 +542,12 @@ namespace Klemp9
 					streamReader.Close();
 				}
 			}
-			catch (Exception ex)
+			catch
 			{
-				ProjectData.SetProjectError(ex);
 				Form1.Diagnose.Add("Keine Sprechstunde", null, null, null);
 				Form1.Diagnose.Add("Praxis geschlossen", null, null, null);
 				Form1.Diagnose.Add("Hilf dir selbst!", null, null, null);
 				this.Text = "Seelenlosklempner II";
-				ProjectData.ClearProjectError();
 			}
 		}
 		public void SaveText(string Dateiname)
@@ -606,12 +564,10 @@ namespace Klemp9
 				}
 				Form1.Sicher = true;
 			}
-			catch (Exception ex)
+			catch
 			{
-				ProjectData.SetProjectError(ex);
 				Interaction.MsgBox("Daten lassen sich nicht speichern!", MsgBoxStyle.OkOnly, null);
 				Form1.Sicher = false;
-				ProjectData.ClearProjectError();
 			}
 		}
 		public void PrintText(string Dateiname)
@@ -624,11 +580,9 @@ namespace Klemp9
 					streamReader.Close();
 				}
 			}
-			catch (Exception ex)
+			catch
 			{
-				ProjectData.SetProjectError(ex);
 				Interaction.MsgBox("Daten lassen sich nicht drucken!", MsgBoxStyle.OkOnly, null);
-				ProjectData.ClearProjectError();
 			}
 		}
 		private void PrintDocument1_PrintPage(object sender, PrintPageEventArgs e)
@@ -724,7 +678,6 @@ namespace Klemp9
 		{
 			this.FormClosed += new FormClosedEventHandler(this.Form1_FormClosed);
 			base.Load += new EventHandler(this.Form1_Load);
-			Form1.__ENCAddToList(this);
 			this.InitializeComponent();
 		}
 		[STAThread]

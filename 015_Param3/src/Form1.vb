@@ -12,7 +12,7 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Text1 = InputBox("Alter: ", , "11")
         If Not IsNumeric(Text1) Then Exit Sub
-        Dim i As Object = -1
+        Dim i As Integer = -1
         ReDim Text2(5)
         ' Stops at an empty entry or after the sixth, within Text2's bounds.
         Do

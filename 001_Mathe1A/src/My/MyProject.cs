@@ -40,11 +40,6 @@ internal static class MyProject {
 
         [System.Diagnostics.DebuggerHidden]
         private static T Create__Instance__<T>(T Instance) where T : System.Windows.Forms.Form, new() {
-            bool SetProjectError(System.Exception exception) {
-                Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(exception);
-                return true;
-            }
-
             if (Instance == null || Instance.IsDisposed) {
                 if (m_FormBeingCreated != null) {
                     if (m_FormBeingCreated.ContainsKey(typeof(T))) {
@@ -58,7 +53,7 @@ internal static class MyProject {
                 try {
                     return new T();
                 }
-                catch (System.Reflection.TargetInvocationException ex) when (SetProjectError(ex) && ex.InnerException != null) {
+                catch (System.Reflection.TargetInvocationException ex) when (ex.InnerException != null) {
                     throw new System.InvalidOperationException(Microsoft.VisualBasic.CompilerServices.Utils.GetResourceString("WinForms_SeeInnerException", ex.InnerException.Message), ex.InnerException);
                 }
                 finally {
